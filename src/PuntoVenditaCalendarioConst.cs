@@ -13,7 +13,7 @@ namespace Sydadex.Base
         public const string TableField_Data = "Data";
         public const string TableField_FLGiornoChiusura = "FLGiornoChiusura";
         public const string TableField_FLDCPresente = "FLDCPresente";
-        public const string TableField_FLDCInfoIVAPresenti = "FLDCInfoIVAPresenti ";
+        public const string TableField_FLDCInfoIVAPresenti = "FLDCInfoIVAPresenti";
         public const string TableField_FLDCImportato = "FLDCImportato";
         public const string TableField_CodStato = "CodStato";
         public const string TableField_Anno = "Anno";
