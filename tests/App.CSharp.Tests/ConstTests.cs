@@ -51,11 +51,12 @@ public class ConstTests
     {
         foreach (var f in Literals(typeof(RelationsConst)))
         {
+            var name = (string)f.GetValue(null);
             var ds = new DataSet();
             var parent = ds.Tables.Add("Parent");
             var child = ds.Tables.Add("Child");
-            var relation = ds.Relations.Add((string)f.GetValue(null), parent.Columns.Add("ID"), child.Columns.Add("ID"));
-            Assert.Same(relation, ds.Relations[(string)f.GetValue(null)]);
+            var relation = ds.Relations.Add(name, parent.Columns.Add("ID"), child.Columns.Add("ID"));
+            Assert.Same(relation, ds.Relations[name]);
         }
     }
 }

@@ -72,11 +72,12 @@ Public Class ConstTests
     <Fact>
     Public Sub RelationNames_FindTheirRelationAgain()
         For Each f In Literals(GetType(RelationsConst))
+            Dim name = CStr(f.GetValue(Nothing))
             Dim ds As New DataSet()
             Dim parent = ds.Tables.Add("Parent")
             Dim child = ds.Tables.Add("Child")
-            Dim relation = ds.Relations.Add(CStr(f.GetValue(Nothing)), parent.Columns.Add("ID"), child.Columns.Add("ID"))
-            Assert.Same(relation, ds.Relations(CStr(f.GetValue(Nothing))))
+            Dim relation = ds.Relations.Add(name, parent.Columns.Add("ID"), child.Columns.Add("ID"))
+            Assert.Same(relation, ds.Relations(name))
         Next
 
         Dim lists As New DataSet()
