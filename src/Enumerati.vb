@@ -27,7 +27,7 @@ Namespace Sydadex.Base
 
         ''' <summary>
         ''' Values are grouped by range: 1 to 3 for selections, 100 to 125 for document rows, 890 to
-        ''' 900 for orders, customer and document header, 901 to 908 for the keypad, and 997 to 999
+        ''' 900 for orders, customer and document header, 901 to 909 for the keypad, and 997 to 999
         ''' for session commands. ResetInterface is 9999 even though it is listed first.
         ''' </summary>
         Public Enum UICommands As Short
@@ -70,7 +70,7 @@ Namespace Sydadex.Base
             KeypadSearch = 903
             KeypadFreeNote = 904
             KeypadCancel = 905
-            KeypadMultiply = 905
+            KeypadMultiply = 909
             KeypadPrepNote = 906
             KeypadSubtotal = 907
             KeypadDiscountValSubtotal = 908

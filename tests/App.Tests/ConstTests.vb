@@ -41,10 +41,12 @@ Public Class ConstTests
             Assert.Equal(CInt(name.Substring(2)), CInt([Enum].Parse(GetType(Enumerati.PuntoVendita_FatturaPA_RegimeFiscale), name)))
         Next
 
-        Dim ranges = {(1, 3), (100, 125), (890, 900), (901, 908), (997, 999), (9999, 9999)}
+        Dim ranges = {(1, 3), (100, 125), (890, 900), (901, 909), (997, 999), (9999, 9999)}
         For Each value As Short In [Enum].GetValues(GetType(Enumerati.UICommands))
             Assert.Contains(ranges, Function(r) value >= r.Item1 AndAlso value <= r.Item2)
         Next
+        Assert.NotEqual(Enumerati.UICommands.KeypadCancel, Enumerati.UICommands.KeypadMultiply)
+        Assert.Equal("KeypadMultiply", Enumerati.UICommands.KeypadMultiply.ToString())
     End Sub
 
     <Fact>
